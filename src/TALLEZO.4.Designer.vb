@@ -1,0 +1,62 @@
+Partial Class TALLEZO
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button70 As System.Windows.Forms.Button
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Button71 As System.Windows.Forms.Button
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Button72 As System.Windows.Forms.Button
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Button74 As System.Windows.Forms.Button
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Button75 As System.Windows.Forms.Button
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Button79 As System.Windows.Forms.Button
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Button78 As System.Windows.Forms.Button
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Button77 As System.Windows.Forms.Button
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Button76 As System.Windows.Forms.Button
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Public WithEvents PortMAN As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Button84 As System.Windows.Forms.Button
+    Friend WithEvents Button85 As System.Windows.Forms.Button
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Button89 As System.Windows.Forms.Button
+    Friend WithEvents Button90 As System.Windows.Forms.Button
+    Friend WithEvents Button92 As System.Windows.Forms.Button
+    Friend WithEvents Button93 As System.Windows.Forms.Button
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Button94 As System.Windows.Forms.Button
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Button95 As System.Windows.Forms.Button
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Public WithEvents Button80 As System.Windows.Forms.Button
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Button83 As System.Windows.Forms.Button
+    Friend WithEvents Button86 As System.Windows.Forms.Button
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Button81 As System.Windows.Forms.Button
+    Friend WithEvents Button82 As System.Windows.Forms.Button
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+
+End Class
