@@ -257,7 +257,7 @@ Partial Class Index
         '
         'BtnWHEELS
         '
-        Me.BtnWHEELS.BackgroundImage = Global.WindowsTALLEZO.My.Resources.Resources.CyriRia_TALLEZO_WHEELS
+        Me.BtnWHEELS.BackgroundImage = Global.WindowsTALLEZO.My.Resources.Resources.TallezoDIY_TALLEZO_WHEELS
         Me.BtnWHEELS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.BtnWHEELS.Location = New System.Drawing.Point(94, 56)
         Me.BtnWHEELS.Name = "BtnWHEELS"

@@ -726,7 +726,7 @@ Partial Class TALLEZO
         Me.Button49.TabIndex = 402
         Me.Button49.UseVisualStyleBackColor = False
         Me.Button48.BackColor = System.Drawing.Color.LightGray
-        Me.Button48.BackgroundImage = Global.WindowsTALLEZO.My.Resources.Resources.CyriRia_TALLEZO_ARMS
+        Me.Button48.BackgroundImage = Global.WindowsTALLEZO.My.Resources.Resources.TallezoDIY_TALLEZO_ARMS
         Me.Button48.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button48.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
         Me.Button48.Location = New System.Drawing.Point(168, 53)

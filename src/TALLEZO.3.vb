@@ -6,7 +6,7 @@ Partial Public Class TALLEZO
 
     Public WithEvents CboBAUD As System.Windows.Forms.ComboBox
 
-    Private Sub openPort_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub openPort_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles openPort.Click
 
         ' Leaves an open link untouched, so a second click does not reconfigure or reopen it.
         If SerialPort1.IsOpen = True Then
@@ -70,7 +70,7 @@ ErrorHandler1:
         Exit Sub
     End Sub
 
-    Private Sub closePort_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub closePort_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles closePort.Click
 
         If SerialPort1.IsOpen = True Then
             SerialPort1.Close()

@@ -59,7 +59,7 @@ Partial Public Class TALLEZO
             ' ones, while panels shown by an earlier block stay visible.
             Button19.Enabled = False
             Label53.Text = "TALLEZO"
-            Button48.BackgroundImage = My.Resources.CyriRia_TALLEZO_PLAIN
+            Button48.BackgroundImage = My.Resources.TallezoDIY_TALLEZO_PLAIN
             Button14.Enabled = True
             PanelCONTROLS.Visible = True
             PanelJOYSTICK.Visible = False
@@ -68,7 +68,7 @@ Partial Public Class TALLEZO
         If My.Settings.TYPE_PLUS Then                                           '10
             Button19.Enabled = True
             Label53.Text = "TALLEZO PLUS"
-            Button48.BackgroundImage = My.Resources.CyriRia_TALLEZO_PLUS
+            Button48.BackgroundImage = My.Resources.TallezoDIY_TALLEZO_PLUS
             Button14.Enabled = True
             PanelCONTROLS.Visible = True
             PanelJOYSTICK.Visible = False
@@ -78,7 +78,7 @@ Partial Public Class TALLEZO
         If My.Settings.TYPE_ROVER Then                                          '11
             Button19.Enabled = True
             Label53.Text = "TALLEZO ROVER"
-            Button48.BackgroundImage = My.Resources.CyriRia_TALLEZO_WHEELS
+            Button48.BackgroundImage = My.Resources.TallezoDIY_TALLEZO_WHEELS
             Button14.Enabled = True
             PanelCONTROLS.Visible = False
             PanelJOYSTICK.Visible = True
@@ -87,7 +87,7 @@ Partial Public Class TALLEZO
         If My.Settings.TYPE_QUAD Then                                           '12
             Button19.Enabled = True
             Label53.Text = "TALLEZO QUADRUPED"
-            Button48.BackgroundImage = My.Resources.CyriRia_TALLEZO_PLUS
+            Button48.BackgroundImage = My.Resources.TallezoDIY_TALLEZO_PLUS
             Button14.Enabled = True
             PanelCONTROLS.Visible = True
             PanelJOYSTICK.Visible = False
@@ -96,7 +96,7 @@ Partial Public Class TALLEZO
         If My.Settings.TYPE_ARMS Then                                           '13
             Button19.Enabled = True
             Label53.Text = "TALLEZO WITH ARMS"
-            Button48.BackgroundImage = My.Resources.CyriRia_TALLEZO_ARMS
+            Button48.BackgroundImage = My.Resources.TallezoDIY_TALLEZO_ARMS
             Button14.Enabled = True
             Label63.Text = "SOUND DETECT"
             PanelCONTROLS.Visible = True
@@ -184,7 +184,7 @@ Partial Public Class TALLEZO
     ''' This runs on a serial-port worker thread, so controls are only touched through Me.Invoke.
     ''' Invoke does not return until the UI thread has run myShowStringMethod with the line.
     ''' </summary>
-    Public Sub SerialPort_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs)
+    Public Sub SerialPort_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
 
         ' If ReadLine fails, execution carries on with indata1 still empty. The UI method is then
         ' invoked with an empty string, which matches no report.
@@ -285,7 +285,7 @@ Partial Public Class TALLEZO
 
 
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
 
         data = ""
         ' "B" is sent on its own, with no speed and no "S" after it.
@@ -307,7 +307,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub SEND_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SEND_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SEND.Click
 
 
         data = ""
@@ -335,7 +335,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
 
         ' The mode cycles 0, 1, 2, 3, 4 and then back to 0. Each step is sent as "J n" and shown
@@ -363,7 +363,7 @@ Partial Public Class TALLEZO
     End Sub
 
 
-    Private Sub clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clear.Click
 
         M1A = False
         M2A = False
@@ -542,7 +542,7 @@ Partial Public Class TALLEZO
     ''' step, red for 1 and gray for 0, and M2_Click to M30_Click follow the same pattern. A click
     ''' only changes local state; nothing is sent until SEND_Click or clear_Click.
     ''' </summary>
-    Private Sub M1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M1.Click
 
         If M1A = False Then
             M1A = True
@@ -560,7 +560,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M2.Click
 
         If M2A = False Then
             M2A = True
@@ -578,7 +578,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M3.Click
 
         If M3A = False Then
             M3A = True
@@ -596,7 +596,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M4.Click
 
         If M4A = False Then
             M4A = True
@@ -615,7 +615,7 @@ Partial Public Class TALLEZO
 
     End Sub
 
-    Private Sub M5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M5.Click
 
         If M5A = False Then
             M5A = True
@@ -633,7 +633,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M6.Click
 
         If M6A = False Then
             M6A = True
@@ -651,7 +651,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M7.Click
 
         If M7A = False Then
             M7A = True
@@ -669,7 +669,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M8.Click
 
         If M8A = False Then
             M8A = True
@@ -688,7 +688,7 @@ Partial Public Class TALLEZO
 
     End Sub
 
-    Private Sub M9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M9.Click
 
         If M9A = False Then
             M9A = True
@@ -706,7 +706,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M10.Click
 
         If M10A = False Then
             M10A = True
@@ -724,7 +724,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M11.Click
 
         If M11A = False Then
             M11A = True
@@ -742,7 +742,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M12.Click
         If M12A = False Then
             M12A = True
         Else
@@ -759,7 +759,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M13.Click
 
         If M13A = False Then
             M13A = True
@@ -777,7 +777,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M14.Click
 
         If M14A = False Then
             M14A = True
@@ -795,7 +795,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M15.Click
 
         If M15A = False Then
             M15A = True
@@ -813,7 +813,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M16.Click
 
         If M16A = False Then
             M16A = True
@@ -831,7 +831,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M17.Click
 
         If M17A = False Then
             M17A = True
@@ -849,7 +849,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M18.Click
 
         If M18A = False Then
             M18A = True
@@ -867,7 +867,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M19.Click
 
         If M19A = False Then
             M19A = True
@@ -885,7 +885,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M20.Click
 
         If M20A = False Then
             M20A = True
@@ -903,7 +903,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M21.Click
 
         If M21A = False Then
             M21A = True
@@ -922,7 +922,7 @@ Partial Public Class TALLEZO
 
     End Sub
 
-    Private Sub M22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M22.Click
 
         If M22A = False Then
             M22A = True
@@ -940,7 +940,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M23.Click
 
         If M23A = False Then
             M23A = True
@@ -958,7 +958,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M24.Click
 
         If M24A = False Then
             M24A = True
@@ -976,7 +976,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M25.Click
 
         If M25A = False Then
             M25A = True
@@ -994,7 +994,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M26.Click
 
         If M26A = False Then
             M26A = True
@@ -1012,7 +1012,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M27.Click
 
         If M27A = False Then
             M27A = True
@@ -1030,7 +1030,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M28.Click
 
         If M28A = False Then
             M28A = True
@@ -1049,7 +1049,7 @@ Partial Public Class TALLEZO
     End Sub
 
 
-    Private Sub M29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M29.Click
 
         If M29A = False Then
             M29A = True
@@ -1067,7 +1067,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub M30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub M30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M30.Click
 
         If M30A = False Then
             M30A = True
@@ -1085,7 +1085,7 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub moonLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub moonLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moonLeft.Click
 
         data = ""
 
@@ -1097,7 +1097,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         data = ""
         TX_data = "M 7 " & speed
@@ -1108,7 +1108,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         data = ""
         TX_data = "M 5 " & speed
@@ -1120,7 +1120,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         data = ""
         TX_data = "M 8 " & speed
@@ -1131,7 +1131,7 @@ Partial Public Class TALLEZO
         sendCommand("S")
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
         data = ""
         ' "H 1" carries no speed value and is followed by "S".

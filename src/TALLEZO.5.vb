@@ -3,7 +3,7 @@ Partial Public Class TALLEZO
     Inherits System.Windows.Forms.Form
 
     'buttons on PG2 (posture high knee)
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ' One-shot posture command. The "S" sent right after it follows every H and K button in
         ' this form.
         data = ""
@@ -13,7 +13,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         data = ""
         TX_data = "H 3"
         data = TX_data
@@ -21,7 +21,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         data = ""
         TX_data = "H 4"
         data = TX_data
@@ -30,7 +30,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         data = ""
         TX_data = "K 5"
         data = TX_data
@@ -38,7 +38,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         data = ""
         TX_data = "K 12"
         data = TX_data
@@ -46,7 +46,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         data = ""
         TX_data = "K 2"
         data = TX_data
@@ -54,7 +54,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         data = ""
         TX_data = "K 6"
         data = TX_data
@@ -62,7 +62,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         data = ""
         TX_data = "D"
         data = TX_data
@@ -70,7 +70,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         ' Cycles 1, 2, 3, then back to 1, so a click at 3 goes to 4 and wraps to 1. The new speed
         ' applies only to commands sent after this click.
         speedmode = speedmode + 1 'toggle speed
@@ -100,7 +100,7 @@ Partial Public Class TALLEZO
 
     'buttons on PG3 (walk)
 
-    Private Sub Button2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button2.MouseDown
         data = ""
         ' Hold-to-move. The move goes out on press and the stop ("S") on release, so the robot
         ' moves only while the button is held. The speed is read at the moment of the press.
@@ -109,41 +109,41 @@ Partial Public Class TALLEZO
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button2.MouseUp
         ' This stop is the only thing that ends the walk started on MouseDown.
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown
         data = ""
         TX_data = "M 1 " & speed 'fw & bw
         data = TX_data
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseUp
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button5.MouseDown
         data = ""
         TX_data = "M 4 " & speed
         data = TX_data
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button5.MouseUp
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button4.MouseDown
         data = ""
         TX_data = "M 3 " & speed
         data = TX_data
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button4.MouseUp
         Me.sendCommand("S")
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class TALLEZO
     '########################TOGGLE PANELS###########################
 
     'dims are set and regions toggles
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'MOUTH
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click 'MOUTH
         ' All panels share the same spot at 580,10. Each toggle hides every other panel so that
         ' only one is visible at a time.
         PANELX.X = 580
@@ -176,7 +176,7 @@ Partial Public Class TALLEZO
         PnlMOUTH.Location = PANELX
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'SOUND
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click 'SOUND
         PANELX.X = 580
         PANELX.Y = 10
         PnlSOUND.Visible = True
@@ -189,7 +189,7 @@ Partial Public Class TALLEZO
         PnlSOUND.Location = PANELX
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'GESTURES
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click 'GESTURES
         PANELX.X = 580
         PANELX.Y = 10
         PnlSOUND.Visible = False
@@ -202,7 +202,7 @@ Partial Public Class TALLEZO
         PnlGESTURES.Location = PANELX
     End Sub
 
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'MOVES
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click 'MOVES
         PANELX.X = 580
         PANELX.Y = 10
         PnlSOUND.Visible = False
@@ -225,7 +225,7 @@ Partial Public Class TALLEZO
 
     End Sub
 
-    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'CALIBRATE
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click 'CALIBRATE
         PANELX.X = 580
         PANELX.Y = 10
         PnlSOUND.Visible = False
@@ -240,7 +240,7 @@ Partial Public Class TALLEZO
 
 
     'gestures buttons
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         ' Gesture commands carry the current speed as the last field, e.g. "M 9 1000". They are
         ' followed at once by "S".
         data = ""
@@ -250,7 +250,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         data = ""
         TX_data = "M 10 " & speed
         data = TX_data
@@ -258,7 +258,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         data = ""
         TX_data = "M 11 " & speed
         data = TX_data
@@ -266,7 +266,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         data = ""
         TX_data = "M 14 " & speed
         data = TX_data
@@ -274,7 +274,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         data = ""
         TX_data = "M 12 " & speed
         data = TX_data
@@ -282,7 +282,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         data = ""
         TX_data = "M 13 " & speed
         data = TX_data
@@ -290,7 +290,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         data = ""
         TX_data = "M 15 " & speed
         data = TX_data
@@ -298,7 +298,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         data = ""
         TX_data = "M 16 " & speed
         data = TX_data
@@ -306,7 +306,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         data = ""
         TX_data = "M 17 " & speed
         data = TX_data
@@ -314,7 +314,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         data = ""
         TX_data = "M 18 " & speed
         data = TX_data
@@ -322,7 +322,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
         data = ""
         TX_data = "M 19 " & speed
         data = TX_data
@@ -342,7 +342,7 @@ Partial Public Class TALLEZO
     ''' <summary>
     ''' H commands carry no speed field. Each one is followed by "S".
     ''' </summary>
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         data = ""
         TX_data = "H 5"
         data = TX_data
@@ -350,7 +350,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         data = ""
         TX_data = "H 6"
         data = TX_data
@@ -358,7 +358,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         data = ""
         TX_data = "H 7"
         data = TX_data
@@ -366,7 +366,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         data = ""
         TX_data = "H 8"
         data = TX_data
@@ -374,7 +374,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         data = ""
         TX_data = "H 9"
         data = TX_data
@@ -382,7 +382,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         data = ""
         TX_data = "H 10"
         data = TX_data
@@ -390,7 +390,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         data = ""
         TX_data = "H 11"
         data = TX_data
@@ -398,7 +398,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         data = ""
         TX_data = "H 12"
         data = TX_data
@@ -416,7 +416,7 @@ Partial Public Class TALLEZO
 
     'skills buttons
 
-    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         ' Skill commands carry no speed field. Each one is followed by "S".
         data = ""
         TX_data = "K 3"
@@ -425,7 +425,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         data = ""
         TX_data = "K 4"
         data = TX_data
@@ -433,7 +433,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         data = ""
         TX_data = "K 7"
         data = TX_data
@@ -441,7 +441,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         data = ""
         TX_data = "K 8"
         data = TX_data
@@ -449,7 +449,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         data = ""
         TX_data = "K 9"
         data = TX_data
@@ -457,7 +457,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         data = ""
         TX_data = "K 10"
         data = TX_data
@@ -465,7 +465,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
         data = ""
         TX_data = "K 11"
         data = TX_data
@@ -473,7 +473,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         data = ""
         TX_data = "K 12"
         data = TX_data
@@ -514,7 +514,7 @@ Partial Public Class TALLEZO
     End Sub
 
     'TRIMS
-    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'SAVE TRIMS
+    Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click 'SAVE TRIMS
         ' Saves the trims currently held in the form, with no range check here. The range is kept
         ' by the up and down buttons.
         data = ""
@@ -529,7 +529,7 @@ Partial Public Class TALLEZO
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'UP LEFT FOOT
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click 'UP LEFT FOOT
         ' Trims are held between -20 and 20. A click at the limit still resends the same angles.
         LeftFoot = LeftFoot + 1
         If LeftFoot > 20 Then
@@ -555,7 +555,7 @@ Partial Public Class TALLEZO
         Me.sendCommand(data)
     End Sub
 
-    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'UP RIGHT FOOT
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click 'UP RIGHT FOOT
         RightFoot = RightFoot + 1
         If RightFoot > 20 Then
             RightFoot = 20
@@ -564,7 +564,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'UP LEFT LEG
+    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click 'UP LEFT LEG
         LeftLeg = LeftLeg + 1
         If LeftLeg > 20 Then
             LeftLeg = 20
@@ -573,7 +573,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'UP RIGHT LEG
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click 'UP RIGHT LEG
         RightLeg = RightLeg + 1
         If RightLeg > 20 Then
             RightLeg = 20
@@ -582,7 +582,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'DOWN LEFT FOOT
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click 'DOWN LEFT FOOT
         ' The lower limit is -20. For example, -20 minus 1 is clamped back to -20.
         LeftFoot = LeftFoot - 1
         If LeftFoot < -20 Then
@@ -592,7 +592,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'DOWN RIGHT FOOT
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click 'DOWN RIGHT FOOT
         RightFoot = RightFoot - 1
         If RightFoot < -20 Then
             RightFoot = -20
@@ -601,7 +601,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'DOWN LEFT LEG
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click 'DOWN LEFT LEG
         LeftLeg = LeftLeg - 1
         If LeftLeg < -20 Then
             LeftLeg = -20
@@ -610,7 +610,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'DOWN RIGHT LEG
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click 'DOWN RIGHT LEG
         RightLeg = RightLeg - 1
         If RightLeg < -20 Then
             RightLeg = -20
@@ -619,7 +619,7 @@ Partial Public Class TALLEZO
         SendTrims()
     End Sub
 
-    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'reset trims
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click 'reset trims
         ' Only the four leg and foot trims are reset, and the arm trims keep their values. Nothing
         ' is sent, so the robot keeps its old pose until a trim button or save sends the zeros.
         LeftFoot = 0
@@ -633,7 +633,7 @@ Partial Public Class TALLEZO
     End Sub
 
     'MODE PAGE=====================
-    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         ' Shows the mode page alone, at the same position as the other panels.
         PANELX.X = 580
         PANELX.Y = 10
@@ -701,12 +701,12 @@ Partial Public Class TALLEZO
         End If
     End Sub
 
-    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'MyTALLEZO HELP
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click 'MyTALLEZO HELP
         ' Shows the Help form.
         Help.Show()
     End Sub
 
-    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'MyTALLEZO DANCE
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click 'MyTALLEZO DANCE
         ' Shows the dance form.
         dance.Show()
     End Sub

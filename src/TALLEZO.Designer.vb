@@ -5,6 +5,1027 @@ Partial Class TALLEZO
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.openPort = New System.Windows.Forms.Button()
+        Me.closePort = New System.Windows.Forms.Button()
+        Me.portChoice = New System.Windows.Forms.ComboBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.moonLeft = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button16 = New System.Windows.Forms.Button()
+        Me.Button17 = New System.Windows.Forms.Button()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Button22 = New System.Windows.Forms.Button()
+        Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.Button25 = New System.Windows.Forms.Button()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Button26 = New System.Windows.Forms.Button()
+        Me.Button27 = New System.Windows.Forms.Button()
+        Me.Button28 = New System.Windows.Forms.Button()
+        Me.Button29 = New System.Windows.Forms.Button()
+        Me.Button30 = New System.Windows.Forms.Button()
+        Me.Button31 = New System.Windows.Forms.Button()
+        Me.Button32 = New System.Windows.Forms.Button()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Button33 = New System.Windows.Forms.Button()
+        Me.Button34 = New System.Windows.Forms.Button()
+        Me.Button35 = New System.Windows.Forms.Button()
+        Me.Button36 = New System.Windows.Forms.Button()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Button37 = New System.Windows.Forms.Button()
+        Me.Button40 = New System.Windows.Forms.Button()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Button41 = New System.Windows.Forms.Button()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Button42 = New System.Windows.Forms.Button()
+        Me.Button43 = New System.Windows.Forms.Button()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Button44 = New System.Windows.Forms.Button()
+        Me.Button45 = New System.Windows.Forms.Button()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Button38 = New System.Windows.Forms.Button()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Button39 = New System.Windows.Forms.Button()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Button56 = New System.Windows.Forms.Button()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Button55 = New System.Windows.Forms.Button()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Button54 = New System.Windows.Forms.Button()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Button53 = New System.Windows.Forms.Button()
+        Me.LblRIGHTLEG = New System.Windows.Forms.Label()
+        Me.Button65 = New System.Windows.Forms.Button()
+        Me.Button66 = New System.Windows.Forms.Button()
+        Me.LblLEFTLEG = New System.Windows.Forms.Label()
+        Me.Button63 = New System.Windows.Forms.Button()
+        Me.Button64 = New System.Windows.Forms.Button()
+        Me.LblRIGHTFOOT = New System.Windows.Forms.Label()
+        Me.Button61 = New System.Windows.Forms.Button()
+        Me.Button62 = New System.Windows.Forms.Button()
+        Me.LblLEFTFOOT = New System.Windows.Forms.Label()
+        Me.Button60 = New System.Windows.Forms.Button()
+        Me.Button59 = New System.Windows.Forms.Button()
+        Me.Button58 = New System.Windows.Forms.Button()
+        Me.Button57 = New System.Windows.Forms.Button()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Button67 = New System.Windows.Forms.Button()
+        Me.Button68 = New System.Windows.Forms.Button()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.Button69 = New System.Windows.Forms.Button()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.LblPORT = New System.Windows.Forms.Label()
+        Me.BTNCLOSE = New System.Windows.Forms.Button()
+        Me.LblPORT2 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.LblRIGHTARM = New System.Windows.Forms.Label()
+        Me.Button98 = New System.Windows.Forms.Button()
+        Me.Button87 = New System.Windows.Forms.Button()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.Button88 = New System.Windows.Forms.Button()
+        Me.Button97 = New System.Windows.Forms.Button()
+        Me.LblLEFTARM = New System.Windows.Forms.Label()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Button91 = New System.Windows.Forms.Button()
+        Me.Button96 = New System.Windows.Forms.Button()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.PicFACK = New System.Windows.Forms.PictureBox()
+        Me.PicACK = New System.Windows.Forms.PictureBox()
+        Me.PnlSOUND = New System.Windows.Forms.Panel()
+        Me.PnlGESTURES = New System.Windows.Forms.Panel()
+        Me.PnlMOVES = New System.Windows.Forms.Panel()
+        Me.PnlCALIBRATE = New System.Windows.Forms.Panel()
+        Me.PnlARMS = New System.Windows.Forms.Panel()
+        Me.PnlMODE = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Button52 = New System.Windows.Forms.Button()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Button51 = New System.Windows.Forms.Button()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.LabelBATT = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.rangetext = New System.Windows.Forms.TextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Button50 = New System.Windows.Forms.Button()
+        Me.Button49 = New System.Windows.Forms.Button()
+        Me.Button48 = New System.Windows.Forms.Button()
+        Me.Button47 = New System.Windows.Forms.Button()
+        Me.Button46 = New System.Windows.Forms.Button()
+        Me.Button21 = New System.Windows.Forms.Button()
+        Me.Button20 = New System.Windows.Forms.Button()
+        Me.Button19 = New System.Windows.Forms.Button()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Button18 = New System.Windows.Forms.Button()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Button14 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.PnlMOUTH = New System.Windows.Forms.Panel()
+        Me.PnlQUAD = New System.Windows.Forms.Panel()
+        Me.GroupCOMMS = New System.Windows.Forms.Panel()
+        Me.clear = New System.Windows.Forms.Button()
+        Me.M1 = New System.Windows.Forms.Button()
+        Me.M2 = New System.Windows.Forms.Button()
+        Me.M3 = New System.Windows.Forms.Button()
+        Me.M4 = New System.Windows.Forms.Button()
+        Me.M5 = New System.Windows.Forms.Button()
+        Me.M6 = New System.Windows.Forms.Button()
+        Me.M7 = New System.Windows.Forms.Button()
+        Me.M8 = New System.Windows.Forms.Button()
+        Me.M9 = New System.Windows.Forms.Button()
+        Me.M10 = New System.Windows.Forms.Button()
+        Me.M11 = New System.Windows.Forms.Button()
+        Me.M12 = New System.Windows.Forms.Button()
+        Me.M13 = New System.Windows.Forms.Button()
+        Me.M14 = New System.Windows.Forms.Button()
+        Me.M15 = New System.Windows.Forms.Button()
+        Me.M16 = New System.Windows.Forms.Button()
+        Me.M17 = New System.Windows.Forms.Button()
+        Me.M18 = New System.Windows.Forms.Button()
+        Me.M19 = New System.Windows.Forms.Button()
+        Me.M20 = New System.Windows.Forms.Button()
+        Me.M21 = New System.Windows.Forms.Button()
+        Me.M22 = New System.Windows.Forms.Button()
+        Me.M23 = New System.Windows.Forms.Button()
+        Me.M24 = New System.Windows.Forms.Button()
+        Me.M25 = New System.Windows.Forms.Button()
+        Me.M26 = New System.Windows.Forms.Button()
+        Me.M27 = New System.Windows.Forms.Button()
+        Me.M28 = New System.Windows.Forms.Button()
+        Me.M29 = New System.Windows.Forms.Button()
+        Me.M30 = New System.Windows.Forms.Button()
+        Me.SEND = New System.Windows.Forms.Button()
+        Me.PanelCONTROLS = New System.Windows.Forms.Panel()
+        Me.PanelJOYSTICK = New System.Windows.Forms.Panel()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.LblY = New System.Windows.Forms.Label()
+        Me.LblX = New System.Windows.Forms.Label()
+        Me.PanelNEOPIXEL = New System.Windows.Forms.Panel()
+        Me.HScrollBarBLUE = New System.Windows.Forms.HScrollBar()
+        Me.HScrollBarGREEN = New System.Windows.Forms.HScrollBar()
+        Me.HScrollBarRED = New System.Windows.Forms.HScrollBar()
+        Me.LabelBLUE = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.LabelRED = New System.Windows.Forms.Label()
+        Me.LabelGREEN = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.ButtonRGB = New System.Windows.Forms.Button()
+        Me.BTNExit = New System.Windows.Forms.Button()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.BTNHelp = New System.Windows.Forms.Button()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.TxtSCROLL = New System.Windows.Forms.TextBox()
+        Me.Button99 = New System.Windows.Forms.Button()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Button70 = New System.Windows.Forms.Button()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Button71 = New System.Windows.Forms.Button()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Button72 = New System.Windows.Forms.Button()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Button73 = New System.Windows.Forms.Button()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Button74 = New System.Windows.Forms.Button()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Button75 = New System.Windows.Forms.Button()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Button79 = New System.Windows.Forms.Button()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Button78 = New System.Windows.Forms.Button()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Button77 = New System.Windows.Forms.Button()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Button76 = New System.Windows.Forms.Button()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.PortMAN = New System.Windows.Forms.ComboBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.Button84 = New System.Windows.Forms.Button()
+        Me.Button85 = New System.Windows.Forms.Button()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.Button89 = New System.Windows.Forms.Button()
+        Me.Button90 = New System.Windows.Forms.Button()
+        Me.Button92 = New System.Windows.Forms.Button()
+        Me.Button93 = New System.Windows.Forms.Button()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Button94 = New System.Windows.Forms.Button()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.Button95 = New System.Windows.Forms.Button()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.Button80 = New System.Windows.Forms.Button()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Button83 = New System.Windows.Forms.Button()
+        Me.Button86 = New System.Windows.Forms.Button()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.Button81 = New System.Windows.Forms.Button()
+        Me.Button82 = New System.Windows.Forms.Button()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.CboBAUD = New System.Windows.Forms.ComboBox()
+        Me.Panel2.SuspendLayout()
+        CType(Me.PicFACK, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicACK, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PnlSOUND.SuspendLayout()
+        Me.PnlGESTURES.SuspendLayout()
+        Me.PnlMOVES.SuspendLayout()
+        Me.PnlCALIBRATE.SuspendLayout()
+        Me.PnlARMS.SuspendLayout()
+        Me.PnlMODE.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.PnlQUAD.SuspendLayout()
+        Me.GroupCOMMS.SuspendLayout()
+        Me.PnlMOUTH.SuspendLayout()
+        Me.PanelCONTROLS.SuspendLayout()
+        Me.PanelJOYSTICK.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelNEOPIXEL.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.CheckBox1)
+        Me.Panel2.Controls.Add(Me.portChoice)
+        Me.Panel2.Controls.Add(Me.LblPORT2)
+        Me.Panel2.Controls.Add(Me.openPort)
+        Me.Panel2.Controls.Add(Me.closePort)
+        Me.Panel2.Controls.Add(Me.PicACK)
+        Me.Panel2.Controls.Add(Me.PicFACK)
+        Me.Panel2.Controls.Add(Me.Label10)
+        Me.Panel2.Controls.Add(Me.TextBox1)
+        Me.Panel2.Controls.Add(Me.Label11)
+        Me.Panel2.Controls.Add(Me.TextBox2)
+        Me.Panel2.Location = New System.Drawing.Point(3, 48)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(162, 160)
+        Me.Panel2.TabIndex = 431
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Checked = True
+        Me.CheckBox1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckBox1.ForeColor = System.Drawing.Color.White
+        Me.CheckBox1.Location = New System.Drawing.Point(3, 3)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(71, 24)
+        Me.CheckBox1.TabIndex = 432
+        Me.CheckBox1.Text = "AUTO"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'portChoice
+        '
+        Me.portChoice.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.portChoice.Location = New System.Drawing.Point(3, 30)
+        Me.portChoice.Name = "portChoice"
+        Me.portChoice.Size = New System.Drawing.Size(150, 26)
+        Me.portChoice.TabIndex = 433
+        '
+        'LblPORT2
+        '
+        Me.LblPORT2.AutoSize = True
+        Me.LblPORT2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblPORT2.ForeColor = System.Drawing.Color.White
+        Me.LblPORT2.Location = New System.Drawing.Point(3, 33)
+        Me.LblPORT2.Name = "LblPORT2"
+        Me.LblPORT2.Size = New System.Drawing.Size(6, 20)
+        Me.LblPORT2.TabIndex = 434
+        Me.LblPORT2.Text = ""
+        Me.LblPORT2.Visible = False
+        '
+        'openPort
+        '
+        Me.openPort.BackColor = System.Drawing.Color.MediumOrchid
+        Me.openPort.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.openPort.ForeColor = System.Drawing.Color.White
+        Me.openPort.Location = New System.Drawing.Point(3, 64)
+        Me.openPort.Name = "openPort"
+        Me.openPort.Size = New System.Drawing.Size(75, 40)
+        Me.openPort.TabIndex = 435
+        Me.openPort.Text = "OPEN"
+        Me.openPort.UseVisualStyleBackColor = False
+        '
+        'closePort
+        '
+        Me.closePort.BackColor = System.Drawing.Color.MediumOrchid
+        Me.closePort.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.closePort.ForeColor = System.Drawing.Color.White
+        Me.closePort.Enabled = False
+        Me.closePort.Location = New System.Drawing.Point(82, 64)
+        Me.closePort.Name = "closePort"
+        Me.closePort.Size = New System.Drawing.Size(75, 40)
+        Me.closePort.TabIndex = 436
+        Me.closePort.Text = "CLOSE"
+        Me.closePort.UseVisualStyleBackColor = False
+        '
+        'PicACK
+        '
+        Me.PicACK.BackColor = System.Drawing.Color.LightGray
+        Me.PicACK.Location = New System.Drawing.Point(3, 112)
+        Me.PicACK.Name = "PicACK"
+        Me.PicACK.Size = New System.Drawing.Size(25, 25)
+        Me.PicACK.TabIndex = 437
+        Me.PicACK.TabStop = False
+        '
+        'PicFACK
+        '
+        Me.PicFACK.BackColor = System.Drawing.Color.LightGray
+        Me.PicFACK.Location = New System.Drawing.Point(33, 112)
+        Me.PicFACK.Name = "PicFACK"
+        Me.PicFACK.Size = New System.Drawing.Size(25, 25)
+        Me.PicFACK.TabIndex = 438
+        Me.PicFACK.TabStop = False
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.ForeColor = System.Drawing.Color.White
+        Me.Label10.Location = New System.Drawing.Point(62, 114)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(21, 13)
+        Me.Label10.TabIndex = 439
+        Me.Label10.Text = "TX"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(85, 111)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(72, 20)
+        Me.TextBox1.TabIndex = 440
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.ForeColor = System.Drawing.Color.White
+        Me.Label11.Location = New System.Drawing.Point(62, 137)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(21, 13)
+        Me.Label11.TabIndex = 441
+        Me.Label11.Text = "RX"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(85, 134)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(72, 20)
+        Me.TextBox2.TabIndex = 442
+        '
+        'PnlSOUND
+        '
+        Me.PnlSOUND.Controls.Add(Me.Label46)
+        Me.PnlSOUND.Controls.Add(Me.Button16)
+        Me.PnlSOUND.Controls.Add(Me.Label15)
+        Me.PnlSOUND.Controls.Add(Me.Button42)
+        Me.PnlSOUND.Controls.Add(Me.Label38)
+        Me.PnlSOUND.Controls.Add(Me.Button44)
+        Me.PnlSOUND.Controls.Add(Me.Label40)
+        Me.PnlSOUND.Controls.Add(Me.Button17)
+        Me.PnlSOUND.Controls.Add(Me.Label16)
+        Me.PnlSOUND.Controls.Add(Me.Button15)
+        Me.PnlSOUND.Controls.Add(Me.Label14)
+        Me.PnlSOUND.Controls.Add(Me.Button43)
+        Me.PnlSOUND.Controls.Add(Me.Label39)
+        Me.PnlSOUND.Controls.Add(Me.Button45)
+        Me.PnlSOUND.Controls.Add(Me.Label41)
+        Me.PnlSOUND.Controls.Add(Me.Button38)
+        Me.PnlSOUND.Controls.Add(Me.Label34)
+        Me.PnlSOUND.Controls.Add(Me.Button41)
+        Me.PnlSOUND.Controls.Add(Me.Label37)
+        Me.PnlSOUND.Controls.Add(Me.Button3)
+        Me.PnlSOUND.Controls.Add(Me.Label13)
+        Me.PnlSOUND.Controls.Add(Me.Button40)
+        Me.PnlSOUND.Controls.Add(Me.Label36)
+        Me.PnlSOUND.Controls.Add(Me.Button39)
+        Me.PnlSOUND.Controls.Add(Me.Label35)
+        Me.PnlSOUND.Controls.Add(Me.Button74)
+        Me.PnlSOUND.Controls.Add(Me.Label74)
+        Me.PnlSOUND.Controls.Add(Me.Button75)
+        Me.PnlSOUND.Controls.Add(Me.Label75)
+        Me.PnlSOUND.Controls.Add(Me.Button72)
+        Me.PnlSOUND.Controls.Add(Me.Label72)
+        Me.PnlSOUND.Controls.Add(Me.Button73)
+        Me.PnlSOUND.Controls.Add(Me.Label73)
+        Me.PnlSOUND.Location = New System.Drawing.Point(604, 56)
+        Me.PnlSOUND.Name = "PnlSOUND"
+        Me.PnlSOUND.Size = New System.Drawing.Size(513, 519)
+        Me.PnlSOUND.TabIndex = 443
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label46.ForeColor = System.Drawing.Color.White
+        Me.Label46.Location = New System.Drawing.Point(150, 474)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(167, 24)
+        Me.Label46.TabIndex = 444
+        Me.Label46.Text = "TALLEZO SOUNDS"
+        '
+        'Button16
+        '
+        Me.Button16.BackColor = System.Drawing.Color.LightGray
+        Me.Button16.Location = New System.Drawing.Point(13, 29)
+        Me.Button16.Name = "Button16"
+        Me.Button16.Size = New System.Drawing.Size(70, 70)
+        Me.Button16.TabIndex = 445
+        Me.Button16.UseVisualStyleBackColor = False
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.ForeColor = System.Drawing.Color.White
+        Me.Label15.Location = New System.Drawing.Point(8, 6)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(80, 18)
+        Me.Label15.TabIndex = 446
+        Me.Label15.Text = "SOUND 2"
+        '
+        'Button42
+        '
+        Me.Button42.BackColor = System.Drawing.Color.LightGray
+        Me.Button42.Location = New System.Drawing.Point(118, 29)
+        Me.Button42.Name = "Button42"
+        Me.Button42.Size = New System.Drawing.Size(70, 70)
+        Me.Button42.TabIndex = 447
+        Me.Button42.UseVisualStyleBackColor = False
+        '
+        'Label38
+        '
+        Me.Label38.AutoSize = True
+        Me.Label38.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label38.ForeColor = System.Drawing.Color.White
+        Me.Label38.Location = New System.Drawing.Point(108, 6)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(90, 18)
+        Me.Label38.TabIndex = 448
+        Me.Label38.Text = "SURPRISE"
+        '
+        'Button44
+        '
+        Me.Button44.BackColor = System.Drawing.Color.LightGray
+        Me.Button44.Location = New System.Drawing.Point(223, 29)
+        Me.Button44.Name = "Button44"
+        Me.Button44.Size = New System.Drawing.Size(70, 70)
+        Me.Button44.TabIndex = 449
+        Me.Button44.UseVisualStyleBackColor = False
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label40.ForeColor = System.Drawing.Color.White
+        Me.Label40.Location = New System.Drawing.Point(229, 6)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(58, 18)
+        Me.Label40.TabIndex = 450
+        Me.Label40.Text = "OHOOH"
+        '
+        'Button17
+        '
+        Me.Button17.BackColor = System.Drawing.Color.LightGray
+        Me.Button17.Location = New System.Drawing.Point(328, 29)
+        Me.Button17.Name = "Button17"
+        Me.Button17.Size = New System.Drawing.Size(70, 70)
+        Me.Button17.TabIndex = 451
+        Me.Button17.UseVisualStyleBackColor = False
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.White
+        Me.Label16.Location = New System.Drawing.Point(323, 6)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(80, 18)
+        Me.Label16.TabIndex = 452
+        Me.Label16.Text = "OHOOH 2"
+        '
+        'Button15
+        '
+        Me.Button15.BackColor = System.Drawing.Color.LightGray
+        Me.Button15.Location = New System.Drawing.Point(13, 145)
+        Me.Button15.Name = "Button15"
+        Me.Button15.Size = New System.Drawing.Size(70, 70)
+        Me.Button15.TabIndex = 453
+        Me.Button15.UseVisualStyleBackColor = False
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.ForeColor = System.Drawing.Color.White
+        Me.Label14.Location = New System.Drawing.Point(14, 122)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(69, 18)
+        Me.Label14.TabIndex = 454
+        Me.Label14.Text = "CUDDLY"
+        '
+        'Button43
+        '
+        Me.Button43.BackColor = System.Drawing.Color.LightGray
+        Me.Button43.Location = New System.Drawing.Point(118, 145)
+        Me.Button43.Name = "Button43"
+        Me.Button43.Size = New System.Drawing.Size(70, 70)
+        Me.Button43.TabIndex = 455
+        Me.Button43.UseVisualStyleBackColor = False
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label39.ForeColor = System.Drawing.Color.White
+        Me.Label39.Location = New System.Drawing.Point(108, 122)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(90, 18)
+        Me.Label39.TabIndex = 456
+        Me.Label39.Text = "SLEEPING"
+        '
+        'Button45
+        '
+        Me.Button45.BackColor = System.Drawing.Color.LightGray
+        Me.Button45.Location = New System.Drawing.Point(223, 145)
+        Me.Button45.Name = "Button45"
+        Me.Button45.Size = New System.Drawing.Size(70, 70)
+        Me.Button45.TabIndex = 457
+        Me.Button45.UseVisualStyleBackColor = False
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label41.ForeColor = System.Drawing.Color.White
+        Me.Label41.Location = New System.Drawing.Point(229, 122)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(58, 18)
+        Me.Label41.TabIndex = 458
+        Me.Label41.Text = "HAPPY"
+        '
+        'Button38
+        '
+        Me.Button38.BackColor = System.Drawing.Color.LightGray
+        Me.Button38.Location = New System.Drawing.Point(328, 145)
+        Me.Button38.Name = "Button38"
+        Me.Button38.Size = New System.Drawing.Size(70, 70)
+        Me.Button38.TabIndex = 459
+        Me.Button38.UseVisualStyleBackColor = False
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label34.ForeColor = System.Drawing.Color.White
+        Me.Label34.Location = New System.Drawing.Point(323, 122)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(80, 18)
+        Me.Label34.TabIndex = 460
+        Me.Label34.Text = "S HAPPY"
+        '
+        'Button41
+        '
+        Me.Button41.BackColor = System.Drawing.Color.LightGray
+        Me.Button41.Location = New System.Drawing.Point(13, 262)
+        Me.Button41.Name = "Button41"
+        Me.Button41.Size = New System.Drawing.Size(70, 70)
+        Me.Button41.TabIndex = 461
+        Me.Button41.UseVisualStyleBackColor = False
+        '
+        'Label37
+        '
+        Me.Label37.AutoSize = True
+        Me.Label37.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label37.ForeColor = System.Drawing.Color.White
+        Me.Label37.Location = New System.Drawing.Point(3, 239)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(90, 18)
+        Me.Label37.TabIndex = 462
+        Me.Label37.Text = "CONFUSED"
+        '
+        'Button3
+        '
+        Me.Button3.BackColor = System.Drawing.Color.LightGray
+        Me.Button3.Location = New System.Drawing.Point(118, 262)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(70, 70)
+        Me.Button3.TabIndex = 463
+        Me.Button3.UseVisualStyleBackColor = False
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.ForeColor = System.Drawing.Color.White
+        Me.Label13.Location = New System.Drawing.Point(108, 239)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(90, 18)
+        Me.Label13.TabIndex = 464
+        Me.Label13.Text = "CONFUSED"
+        '
+        'Button40
+        '
+        Me.Button40.BackColor = System.Drawing.Color.LightGray
+        Me.Button40.Location = New System.Drawing.Point(223, 262)
+        Me.Button40.Name = "Button40"
+        Me.Button40.Size = New System.Drawing.Size(70, 70)
+        Me.Button40.TabIndex = 465
+        Me.Button40.UseVisualStyleBackColor = False
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label36.ForeColor = System.Drawing.Color.White
+        Me.Label36.Location = New System.Drawing.Point(239, 239)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(38, 18)
+        Me.Label36.TabIndex = 466
+        Me.Label36.Text = "SAD"
+        '
+        'Button39
+        '
+        Me.Button39.BackColor = System.Drawing.Color.LightGray
+        Me.Button39.Location = New System.Drawing.Point(328, 262)
+        Me.Button39.Name = "Button39"
+        Me.Button39.Size = New System.Drawing.Size(70, 70)
+        Me.Button39.TabIndex = 467
+        Me.Button39.UseVisualStyleBackColor = False
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label35.ForeColor = System.Drawing.Color.White
+        Me.Label35.Location = New System.Drawing.Point(302, 239)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(122, 18)
+        Me.Label35.TabIndex = 468
+        Me.Label35.Text = "HAPPY SHORT"
+        '
+        'Button74
+        '
+        Me.Button74.BackColor = System.Drawing.Color.LightGray
+        Me.Button74.Location = New System.Drawing.Point(13, 377)
+        Me.Button74.Name = "Button74"
+        Me.Button74.Size = New System.Drawing.Size(70, 70)
+        Me.Button74.TabIndex = 469
+        Me.Button74.UseVisualStyleBackColor = False
+        '
+        'Label74
+        '
+        Me.Label74.AutoSize = True
+        Me.Label74.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label74.ForeColor = System.Drawing.Color.White
+        Me.Label74.Location = New System.Drawing.Point(14, 354)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(69, 18)
+        Me.Label74.TabIndex = 470
+        Me.Label74.Text = "FART 1"
+        '
+        'Button75
+        '
+        Me.Button75.BackColor = System.Drawing.Color.LightGray
+        Me.Button75.Location = New System.Drawing.Point(118, 377)
+        Me.Button75.Name = "Button75"
+        Me.Button75.Size = New System.Drawing.Size(70, 70)
+        Me.Button75.TabIndex = 471
+        Me.Button75.UseVisualStyleBackColor = False
+        '
+        'Label75
+        '
+        Me.Label75.AutoSize = True
+        Me.Label75.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label75.ForeColor = System.Drawing.Color.White
+        Me.Label75.Location = New System.Drawing.Point(119, 354)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(69, 18)
+        Me.Label75.TabIndex = 472
+        Me.Label75.Text = "FART 2"
+        '
+        'Button72
+        '
+        Me.Button72.BackColor = System.Drawing.Color.LightGray
+        Me.Button72.Location = New System.Drawing.Point(223, 377)
+        Me.Button72.Name = "Button72"
+        Me.Button72.Size = New System.Drawing.Size(70, 70)
+        Me.Button72.TabIndex = 473
+        Me.Button72.UseVisualStyleBackColor = False
+        '
+        'Label72
+        '
+        Me.Label72.AutoSize = True
+        Me.Label72.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label72.ForeColor = System.Drawing.Color.White
+        Me.Label72.Location = New System.Drawing.Point(224, 354)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(69, 18)
+        Me.Label72.TabIndex = 474
+        Me.Label72.Text = "FART 3"
+        '
+        'Button73
+        '
+        Me.Button73.BackColor = System.Drawing.Color.LightGray
+        Me.Button73.Location = New System.Drawing.Point(328, 377)
+        Me.Button73.Name = "Button73"
+        Me.Button73.Size = New System.Drawing.Size(70, 70)
+        Me.Button73.TabIndex = 475
+        Me.Button73.UseVisualStyleBackColor = False
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.ForeColor = System.Drawing.Color.White
+        Me.Label73.Location = New System.Drawing.Point(329, 354)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(69, 18)
+        Me.Label73.TabIndex = 476
+        Me.Label73.Text = "MODE 1"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.White
+        Me.Label1.Location = New System.Drawing.Point(19, 6)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(58, 18)
+        Me.Label1.TabIndex = 477
+        Me.Label1.Text = "HAPPY"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.ForeColor = System.Drawing.Color.White
+        Me.Label8.Location = New System.Drawing.Point(113, 6)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(80, 18)
+        Me.Label8.TabIndex = 478
+        Me.Label8.Text = "S HAPPY"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.White
+        Me.Label9.Location = New System.Drawing.Point(239, 6)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(38, 18)
+        Me.Label9.TabIndex = 479
+        Me.Label9.Text = "SAD"
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.White
+        Me.Label12.Location = New System.Drawing.Point(318, 6)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(90, 18)
+        Me.Label12.TabIndex = 480
+        Me.Label12.Text = "SLEEPING"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.ForeColor = System.Drawing.Color.White
+        Me.Label19.Location = New System.Drawing.Point(24, 122)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(48, 18)
+        Me.Label19.TabIndex = 481
+        Me.Label19.Text = "FART"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.ForeColor = System.Drawing.Color.White
+        Me.Label20.Location = New System.Drawing.Point(108, 122)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(90, 18)
+        Me.Label20.TabIndex = 482
+        Me.Label20.Text = "CONFUSED"
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.ForeColor = System.Drawing.Color.White
+        Me.Label21.Location = New System.Drawing.Point(234, 122)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(48, 18)
+        Me.Label21.TabIndex = 483
+        Me.Label21.Text = "LOVE"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.White
+        Me.Label2.Location = New System.Drawing.Point(334, 122)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(58, 18)
+        Me.Label2.TabIndex = 484
+        Me.Label2.Text = "ANGRY"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.ForeColor = System.Drawing.Color.White
+        Me.Label22.Location = New System.Drawing.Point(323, 239)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(80, 18)
+        Me.Label22.TabIndex = 485
+        Me.Label22.Text = "VICTORY"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.White
+        Me.Label4.Location = New System.Drawing.Point(11, 6)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(90, 18)
+        Me.Label4.TabIndex = 486
+        Me.Label4.Text = "MOONWALK"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.White
+        Me.Label5.Location = New System.Drawing.Point(116, 6)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(90, 18)
+        Me.Label5.TabIndex = 487
+        Me.Label5.Text = "MOONWALK"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.White
+        Me.Label6.Location = New System.Drawing.Point(222, 6)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(80, 18)
+        Me.Label6.TabIndex = 488
+        Me.Label6.Text = "UP DOWN"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.ForeColor = System.Drawing.Color.White
+        Me.Label7.Location = New System.Drawing.Point(330, 6)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(58, 18)
+        Me.Label7.TabIndex = 489
+        Me.Label7.Text = "SWING"
+        '
+        'Button6
+        '
+        Me.Button6.BackColor = System.Drawing.Color.Gold
+        Me.Button6.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button6.Location = New System.Drawing.Point(85, 88)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(70, 70)
+        Me.Button6.TabIndex = 490
+        Me.Button6.Text = "mode"
+        Me.Button6.UseVisualStyleBackColor = False
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.ForeColor = System.Drawing.Color.White
+        Me.Label17.Location = New System.Drawing.Point(300, 303)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(86, 20)
+        Me.Label17.TabIndex = 491
+        Me.Label17.Text = "DISTANCE"
+        '
+        'rangetext
+        '
+        Me.rangetext.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rangetext.Location = New System.Drawing.Point(295, 412)
+        Me.rangetext.Name = "rangetext"
+        Me.rangetext.Size = New System.Drawing.Size(75, 26)
+        Me.rangetext.TabIndex = 492
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.ForeColor = System.Drawing.Color.White
+        Me.Label18.Location = New System.Drawing.Point(398, 303)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(56, 20)
+        Me.Label18.TabIndex = 493
+        Me.Label18.Text = "SPEED"
+        '
+        'PortMAN
+        '
+        Me.PortMAN.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PortMAN.Items.AddRange(New Object() {"COM1", "COM2", "COM3", "COM4", "COM5", "COM6", "COM7", "COM8", "COM9"})
+        Me.PortMAN.Location = New System.Drawing.Point(141, 26)
+        Me.PortMAN.Name = "PortMAN"
+        Me.PortMAN.Size = New System.Drawing.Size(105, 26)
+        Me.PortMAN.TabIndex = 494
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TALLEZO))
         '

@@ -106,7 +106,7 @@ Partial Public Class dance
         xx = MousePosition.X
 
         ' Handlers for pictureboxes added on to the surface, these are used to move figures on the surface
-        AddHandler newPictureBox(CNT).Click, AddressOf a
+        AddHandler newPictureBox(CNT).MouseClick, AddressOf pbxNewZoneClicked
         AddHandler newPictureBox(CNT).MouseMove, AddressOf pbxNewZoneMoved
         AddHandler newPictureBox(CNT).MouseDown, AddressOf pbxNewZoneDown
         AddHandler newPictureBox(CNT).MouseUp, AddressOf pbxNewZoneUp

@@ -293,9 +293,8 @@ Partial Public Class dance
         ' MousePosition is in screen coordinates, not relative to Pic or the form.
         YY = MousePosition.Y
         xx = MousePosition.X
-        ' Sound copies get click handler b and gesture copies get c. The mouse move, down and up
-        ' handlers are shared by both kinds.
-        AddHandler newPictureBox(CNT).Click, AddressOf Me.b
+        ' Sound and gesture copies share the same click, mouse move, down and up handlers.
+        AddHandler newPictureBox(CNT).MouseClick, AddressOf Me.pbxNewZoneClicked
         AddHandler newPictureBox(CNT).MouseMove, AddressOf Me.pbxNewZoneMoved
         AddHandler newPictureBox(CNT).MouseDown, AddressOf Me.pbxNewZoneDown
         AddHandler newPictureBox(CNT).MouseUp, AddressOf Me.pbxNewZoneUp
@@ -313,8 +312,8 @@ Partial Public Class dance
 
     End Sub
     ''' <summary>
-    ''' This follows the same steps as the sound handler, except for the gesture codes, click
-    ''' handler c, and Label57 also being shown.
+    ''' This follows the same steps as the sound handler, except for the gesture codes and
+    ''' Label57 also being shown.
     ''' </summary>
     Private Sub PicGHAPPY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicGCONFUSED.Click, PicGMAGIC.Click, PicGFART.Click, PicGWAVE.Click, PicGLOVE.Click, PicGHAPPY.Click, PicGFRETFUL.Click, PicGANGRY.Click, PicGFAIL.Click, PicGSAD.Click, PicGSHAPPY.Click, PicGSLEEPING.Click, PicGVICTORY.Click
 
@@ -381,7 +380,7 @@ Partial Public Class dance
         Pic.Controls.Add(CType(newPictureBox(CNT), Control))
         YY = MousePosition.Y
         xx = MousePosition.X
-        AddHandler newPictureBox(CNT).Click, AddressOf Me.c
+        AddHandler newPictureBox(CNT).MouseClick, AddressOf Me.pbxNewZoneClicked
         AddHandler newPictureBox(CNT).MouseMove, AddressOf Me.pbxNewZoneMoved
         AddHandler newPictureBox(CNT).MouseDown, AddressOf Me.pbxNewZoneDown
         AddHandler newPictureBox(CNT).MouseUp, AddressOf Me.pbxNewZoneUp
