@@ -19,6 +19,10 @@ Namespace My
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
+        ' Mono leaves the text out of an auto-sized label with a border, such as the dance screen's
+        ' step names and repeats, unless text is drawn the compatible (GDI+) way.
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering As Boolean = True
+
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.WindowsTALLEZO.Index
