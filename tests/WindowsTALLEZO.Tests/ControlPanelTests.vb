@@ -2,6 +2,7 @@ Imports System.Drawing
 Imports System.IO.Ports
 Imports System.Reflection
 
+<Collection("forms")>
 Public Class ControlPanelTests
 
     Private Shared Function Panel() As WindowsTALLEZO.TALLEZO

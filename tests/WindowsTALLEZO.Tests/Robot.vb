@@ -27,13 +27,17 @@ Friend Module Robot
                                                             If e.Data IsNot Nothing Then SyncLock received : received.Add(e.Data) : End SyncLock
                                                         End Sub
             robotProcess.BeginOutputReadLine()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() robotProcess.Kill()
             Do Until File.Exists(link)
                 Thread.Sleep(20)
             Loop
         End If
         Thread.Sleep(100)
         SyncLock received : received.Clear() : End SyncLock
+    End Sub
+
+    ''' <summary>Stops the stand-in once every test has run.</summary>
+    Public Sub Finish()
+        If robotProcess IsNot Nothing Then robotProcess.Kill()
     End Sub
 
     ''' <summary>Checks that the stand-in has received exactly these lines since the last check.</summary>
@@ -91,3 +95,17 @@ Friend Module Robot
         Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 End Module
+
+''' <summary>Every test class runs in this one collection, which stops the stand-in at the end.</summary>
+<CollectionDefinition("forms")>
+Public Class FormsCollection
+    Implements ICollectionFixture(Of StandIn)
+End Class
+
+Public Class StandIn
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+End Class

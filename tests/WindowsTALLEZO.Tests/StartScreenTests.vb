@@ -1,6 +1,7 @@
 Imports System.Reflection
 Imports WindowsTALLEZO.My
 
+<Collection("forms")>
 Public Class StartScreenTests
 
     Private Shared Function ShownPage() As Integer
