@@ -291,6 +291,27 @@ Partial Public Class dance
 
 
     ''' <summary>
+    ''' Moves the end point of the shape or measurement being drawn to the mouse, and keeps the
+    ''' ellipse's corner and size, which Layout1_MouseUp draws from, in step with the two points.
+    ''' </summary>
+    Private Sub Layout1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Pic.MouseMove, PctMOVE1.MouseMove
+        If m_Drawing Then
+            m_X2 = e.X
+            m_Y2 = e.Y
+            circleX = Math.Min(m_X1, m_X2)
+            circleY = Math.Min(m_Y1, m_Y2)
+            circlewidth = Math.Abs(m_X2 - m_X1)
+            circleheight = Math.Abs(m_Y2 - m_Y1)
+            If measure Then
+                measure_X2 = e.X
+                measure_Y2 = e.Y
+                measure_ZX = measure_X2 - measure_X1
+                measure_ZY = measure_Y2 - measure_Y1
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' This handles both the form and Pic, so e.X and e.Y are relative to whichever control raised
     ''' the event.
     ''' </summary>

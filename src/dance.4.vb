@@ -178,8 +178,8 @@ Partial Public Class dance
 		End If
 	End Sub
 	''' <summary>
-	''' Clears slot 1 back to the logo image, "EMPTY" and a repeat count of 1, the lowest allowed
-	''' value. Slots 2 to 16 below do the same for their own controls.
+	''' Clears slot 1 back to the logo image, "EMPTY", a repeat count of 1, the lowest allowed
+	''' value, and no command. Slots 2 to 16 below do the same for their own controls.
 	''' </summary>
 	Private Sub BtnMOVE1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE1.Click
@@ -188,6 +188,7 @@ Partial Public Class dance
 		numberMOVES1 = 1
 		' The integer count is written to Text through implicit conversion.
 		LblMOVE1times.Text = numberMOVES1
+		idMOVES1 = ""
 	End Sub
 	Private Sub BtnMOVE2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE2.Click
@@ -195,6 +196,7 @@ Partial Public Class dance
 		LblMOVE2.Text = "EMPTY"
 		numberMOVES2 = 1
 		LblMOVE2times.Text = numberMOVES2
+		idMOVES2 = ""
 	End Sub
 	Private Sub BtnMOVE3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE3.Click
@@ -202,6 +204,7 @@ Partial Public Class dance
 		LblMOVE3.Text = "EMPTY"
 		numberMOVES3 = 1
 		LblMOVE3times.Text = numberMOVES3
+		idMOVES3 = ""
 	End Sub
 	Private Sub BtnMOVE4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE4.Click
@@ -209,6 +212,7 @@ Partial Public Class dance
 		LblMOVE4.Text = "EMPTY"
 		numberMOVES4 = 1
 		LblMOVE4times.Text = numberMOVES4
+		idMOVES4 = ""
 	End Sub
 	Private Sub BtnMOVE5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE5.Click
@@ -216,6 +220,7 @@ Partial Public Class dance
 		LblMOVE5.Text = "EMPTY"
 		numberMOVES5 = 1
 		LblMOVE5times.Text = numberMOVES5
+		idMOVES5 = ""
 	End Sub
 	Private Sub BtnMOVE6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE6.Click
@@ -223,6 +228,7 @@ Partial Public Class dance
 		LblMOVE6.Text = "EMPTY"
 		numberMOVES6 = 1
 		LblMOVE6times.Text = numberMOVES6
+		idMOVES6 = ""
 	End Sub
 	Private Sub BtnMOVE7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE7.Click
@@ -230,6 +236,7 @@ Partial Public Class dance
 		LblMOVE7.Text = "EMPTY"
 		numberMOVES7 = 1
 		LblMOVE7times.Text = numberMOVES7
+		idMOVES7 = ""
 	End Sub
 	Private Sub BtnMOVE8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE8.Click
@@ -237,6 +244,7 @@ Partial Public Class dance
 		LblMOVE8.Text = "EMPTY"
 		numberMOVES8 = 1
 		LblMOVE8times.Text = numberMOVES8
+		idMOVES8 = ""
 	End Sub
 	Private Sub BtnMOVE9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE9.Click
@@ -244,6 +252,7 @@ Partial Public Class dance
 		LblMOVE9.Text = "EMPTY"
 		numberMOVES9 = 1
 		LblMOVE9times.Text = numberMOVES9
+		idMOVES9 = ""
 	End Sub
 	Private Sub BtnMOVE10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE10.Click
@@ -251,6 +260,7 @@ Partial Public Class dance
 		LblMOVE10.Text = "EMPTY"
 		numberMOVES10 = 1
 		LblMOVE10times.Text = numberMOVES10
+		idMOVES10 = ""
 	End Sub
 	Private Sub BtnMOVE11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE11.Click
@@ -258,6 +268,7 @@ Partial Public Class dance
 		LblMOVE11.Text = "EMPTY"
 		numberMOVES11 = 1
 		LblMOVE11times.Text = numberMOVES11
+		idMOVES11 = ""
 	End Sub
 	Private Sub BtnMOVE12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE12.Click
@@ -265,6 +276,7 @@ Partial Public Class dance
 		LblMOVE12.Text = "EMPTY"
 		numberMOVES12 = 1
 		LblMOVE12times.Text = numberMOVES12
+		idMOVES12 = ""
 	End Sub
 	Private Sub BtnMOVE13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE13.Click
@@ -272,6 +284,7 @@ Partial Public Class dance
 		LblMOVE13.Text = "EMPTY"
 		numberMOVES13 = 1
 		LblMOVE13times.Text = numberMOVES13
+		idMOVES13 = ""
 	End Sub
 	Private Sub BtnMOVE14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE14.Click
@@ -279,6 +292,7 @@ Partial Public Class dance
 		LblMOVE14.Text = "EMPTY"
 		numberMOVES14 = 1
 		LblMOVE14times.Text = numberMOVES14
+		idMOVES14 = ""
 	End Sub
 	Private Sub BtnMOVE15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE15.Click
@@ -286,6 +300,7 @@ Partial Public Class dance
 		LblMOVE15.Text = "EMPTY"
 		numberMOVES15 = 1
 		LblMOVE15times.Text = numberMOVES15
+		idMOVES15 = ""
 	End Sub
 	Private Sub BtnMOVE16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 		Handles BtnMOVE16.Click
@@ -293,6 +308,7 @@ Partial Public Class dance
 		LblMOVE16.Text = "EMPTY"
 		numberMOVES16 = 1
 		LblMOVE16times.Text = numberMOVES16
+		idMOVES16 = ""
 	End Sub
 	Private Sub BTNExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 	Handles BTNExit.Click
