@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 <Collection("forms")>
 Public Class DanceTests
@@ -13,13 +12,9 @@ Public Class DanceTests
         Return Forms.dance
     End Function
 
-    Private Shared Function Slot(Of T)(d As WindowsTALLEZO.dance, name As String) As T
-        Return d.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
-    End Function
-
     ''' <summary>Clicks an icon, as the user does, and gives back the copy it puts on the stage.</summary>
     Private Shared Function Pick(d As WindowsTALLEZO.dance, icon As PictureBox) As PictureBox
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(icon, {EventArgs.Empty})
+        Mouse(icon, "Click")
         Return d.newPictureBox(d.CNT)
     End Function
 
@@ -68,9 +63,9 @@ Public Class DanceTests
         Run(Sub()
                 Dim d = OpenDance(False)
                 For n = 1 To 16
-                    Dim up = Slot(Of Button)(d, "BtnMOVE" & n & "up")
-                    Dim down = Slot(Of Button)(d, "BtnMOVE" & n & "down")
-                    Dim times = Slot(Of Label)(d, "LblMOVE" & n & "times")
+                    Dim up = Hidden(Of Button)(d, "BtnMOVE" & n & "up")
+                    Dim down = Hidden(Of Button)(d, "BtnMOVE" & n & "down")
+                    Dim times = Hidden(Of Label)(d, "LblMOVE" & n & "times")
                     For i = 1 To 9
                         up.PerformClick()
                     Next

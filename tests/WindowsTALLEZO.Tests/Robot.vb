@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
@@ -76,24 +75,6 @@ Friend Module Robot
             panel.SerialPort_DataReceived(panel.SerialPort1, Nothing)
         Loop
     End Sub
-
-    ''' <summary>Raises a control's own mouse event (MouseDown, MouseMove or MouseUp).</summary>
-    Public Sub Mouse(target As Control, name As String, Optional x As Integer = 10, Optional y As Integer = 10)
-        GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
-            target, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-    End Sub
-
-    ''' <summary>Clicks each button in turn.</summary>
-    Public Sub Click(ParamArray buttons() As Button)
-        For Each b In buttons
-            b.PerformClick()
-        Next
-    End Sub
-
-    ''' <summary>A control the form keeps Private.</summary>
-    Public Function Hidden(Of T)(form As Form, name As String) As T
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
-    End Function
 End Module
 
 ''' <summary>Every test class runs in this one collection, which stops the stand-in at the end.</summary>

@@ -89,4 +89,22 @@ Friend Module Ui
         End Try
         Return texts
     End Function
+
+    ''' <summary>Raises a control's own mouse event (Click, MouseDown, MouseMove or MouseUp).</summary>
+    Public Sub Mouse(target As Control, name As String)
+        GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+            target, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
+    End Sub
+
+    ''' <summary>Clicks each button in turn.</summary>
+    Public Sub Click(ParamArray buttons() As Button)
+        For Each b In buttons
+            b.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>A control the form keeps Private.</summary>
+    Public Function Hidden(Of T)(form As Form, name As String) As T
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
 End Module
