@@ -15,10 +15,11 @@ Friend Module Ui
             Dim made As SynchronizationContext = Nothing
             Dim ready As New ManualResetEvent(False)
             Dim t As New Thread(Sub()
+                                    made = New WindowsFormsSynchronizationContext()
+                                    SynchronizationContext.SetSynchronizationContext(made)
+                                    ready.Set()
+                                    ' EXIT on the start screen ends the message loop, so it starts again.
                                     Do
-                                        made = New WindowsFormsSynchronizationContext()
-                                        SynchronizationContext.SetSynchronizationContext(made)
-                                        ready.Set()
                                         System.Windows.Forms.Application.Run()
                                     Loop
                                 End Sub)
