@@ -104,13 +104,12 @@ ErrorHandler1:
 
         TextBox1.Text = data
 
+        On Error GoTo ErrorHandler
 
         SerialPort1.Write(cmd)
 
         ' Every command is terminated with CR LF.
         SerialPort1.Write(vbCrLf)
-
-        On Error GoTo ErrorHandler
 
         Exit Function
 

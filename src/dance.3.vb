@@ -267,13 +267,15 @@ Partial Public Class dance
     Private Sub SaveSnapshot()
         Dim new_bm As New Bitmap(Pic.Size.Width, Pic.Size.Height)
         ' m_BufferGraphics is left pointing at the new bitmap, so later drawing through it lands
-        ' in the buffer that Paint shows.
+        ' in the buffer that Paint shows. The old Graphics and bitmap are disposed once replaced.
+        If Not (m_BufferGraphics Is Nothing) Then m_BufferGraphics.Dispose()
         m_BufferGraphics = Graphics.FromImage(new_bm)
         If Not (m_BufferBitmap Is Nothing) Then
             ' The previous buffer is copied at (0,0) into a bitmap sized to Pic's current size. If
             ' Pic has shrunk, the old content is cropped. If it has grown, the added area stays
             ' blank.
             m_BufferGraphics.DrawImage(m_BufferBitmap, 0, 0)
+            m_BufferBitmap.Dispose()
         End If
         m_BufferBitmap = new_bm
     End Sub

@@ -53,7 +53,9 @@ Partial Public Class dance
 				' The line is drawn into the buffer before DrawPicture is called, so that call
 				' already sees it.
 				m_BufferGraphics.DrawLine(myPen, startPOINT(CNTLINE).X, startPOINT(CNTLINE).Y, endPOINT(CNTLINE).X, endPOINT(CNTLINE).Y)
-				DrawPicture(Pic.CreateGraphics)
+				Using gr As Graphics = Pic.CreateGraphics
+					DrawPicture(gr)
+				End Using
 
 			End If
 		End If
@@ -90,7 +92,9 @@ Partial Public Class dance
 				lineStylearrow(CNTLINEarrow) = myPenStyle
 
 				m_BufferGraphics.DrawLine(myPen, startPOINTarrow(CNTLINEarrow).X, startPOINTarrow(CNTLINEarrow).Y, endPOINTarrow(CNTLINEarrow).X, endPOINTarrow(CNTLINEarrow).Y)
-				DrawPicture(Pic.CreateGraphics)
+				Using gr As Graphics = Pic.CreateGraphics
+					DrawPicture(gr)
+				End Using
 			End If
 		End If
 		' square 
@@ -129,7 +133,9 @@ Partial Public Class dance
 				LineColoursquare(CNTLINEsquare) = myColorsquare
 				lineStylesquare(CNTLINEsquare) = myPenStyle
 
-				DrawPicture(Pic.CreateGraphics)
+				Using gr As Graphics = Pic.CreateGraphics
+					DrawPicture(gr)
+				End Using
 			End If
 		End If
 		' elipse
@@ -163,7 +169,9 @@ Partial Public Class dance
 				lineStylecircle(CNTLINEcircle) = myPenStyle
 
 				m_BufferGraphics.DrawEllipse(myPen, startPOINTcircle(CNTLINEcircle).X, startPOINTcircle(CNTLINEcircle).Y, endPOINTcircle(CNTLINEcircle).X, endPOINTcircle(CNTLINEcircle).Y)
-				DrawPicture(Pic.CreateGraphics)
+				Using gr As Graphics = Pic.CreateGraphics
+					DrawPicture(gr)
+				End Using
 			End If
 		End If
 

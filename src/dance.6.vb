@@ -3,8 +3,10 @@ Partial Public Class dance
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Timer1 fires TimeOut after 5000 ms. Timer2 drives the on-screen countdown that starts
-        ' from the same 5000.
+        ' from the same 5000. Neither ticks while this runs, so a serial read gives up after the
+        ' same time.
         Timer1.Interval = 5000
+        TALLEZO.SerialPort1.ReadTimeout = Timer1.Interval
         timeremaining = 5000
         Timer1.Enabled = True
         Timer2.Enabled = True
@@ -14,11 +16,14 @@ Partial Public Class dance
         Label55.Text = "START"
         ' This shows the ids of steps one to eight only.
         Label54.Text = idMOVES1 + idMOVES2 + idMOVES3 + idMOVES4 + idMOVES5 + idMOVES6 + idMOVES7 + idMOVES8
-        ' This is checked after the timers are enabled, so they remain enabled when this exits.
+        ' This is checked after the timers are enabled, so they are switched off when this exits.
         If TALLEZO.SerialPort1.IsOpen = False Then
+            Timer1.Enabled = False
+            Timer2.Enabled = False
             MsgBox(TALLEZO.SerialPort1.PortName + " is not connected")
             Exit Sub
         End If
+        On Error GoTo TimedOut
         '******************************************
         'Step1
         '******************************************
@@ -36,7 +41,7 @@ Partial Public Class dance
                 Do While DANCEFAcknowledgeRX = False
                     ' TimeOut is checked only after ReadLine returns. A silent robot leaves this
                     ' call blocked until SerialPort.ReadLine itself returns or throws its timeout
-                    ' exception.
+                    ' exception, which ends the run at TimedOut.
                     Dim str = TALLEZO.SerialPort1.ReadLine
                     Me.Invoke(myD1, str)
                     Label55.Text = "WAITING"
@@ -571,12 +576,19 @@ Partial Public Class dance
         Timer1.Enabled = False
         Timer2.Enabled = False
 
-' Reached on normal completion and on timeout. A timeout jump skips the closing "M 0" and "S"
-' commands and the timer shutdown above, so both timers keep running on that path.
+' Reached on normal completion and on timeout. A timeout skips the closing "M 0" and "S"
+' commands; one from a read or a failed port switches both timers off at TimedOut first.
 exit1:
         If TimeOut Then
             Label55.Text = "TIME OUT ERROR"
         End If
+        Exit Sub
+
+TimedOut:
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        TimeOut = True
+        Resume exit1
     End Sub
 
     ''' <summary>
@@ -595,6 +607,7 @@ exit1:
         DANCEFAcknowledgeRX = False
         PicACK.BackColor = Color.LightGray
         PicFACK.BackColor = Color.LightGray
+        On Error GoTo SerialPort_ErrorReceived
         ' The command and vbNewLine are written separately. The robot sees the command text
         ' followed by a line break.
         TALLEZO.SerialPort1.Write(cmd)
@@ -603,9 +616,6 @@ exit1:
         ' acknowledgement, so the caller's wait loop starts reading after it.
         Dim str = TALLEZO.SerialPort1.ReadLine
         Me.Invoke(myD1, str)
-        ' This handler is armed only after the Write and ReadLine calls, so exceptions from them
-        ' are not caught here and pass to the caller.
-        On Error GoTo SerialPort_ErrorReceived
 
         Exit Function
 SerialPort_ErrorReceived:

@@ -59,6 +59,9 @@ Public Class ControlPanelTests
                 Assert.Equal({"COM9 is Unavailable"}, Boxes(Sub() p.openPort.PerformClick()))
                 Assert.Equal({"COM9 is not connected", "COM9 is not connected"}, Boxes(Sub() p.Button7.PerformClick()))
                 Expect()
+                Connect()
+                Unplug()
+                Assert.Empty(Boxes(Sub() p.Button7.PerformClick()))
             End Sub)
     End Sub
 

@@ -134,6 +134,12 @@ Public Class DanceTests
                 d.Button1.PerformClick()
                 Expect("M 8", "S", "M 8", "S", "M 8", "S", "K 4", "S", "K 4", "S", "M 0", "S")
                 Assert.Equal(Color.Green, d.PicFACK.BackColor)
+                Signal("STOP")
+                Forms.TALLEZO.SerialPort1.DiscardInBuffer()
+                Threading.Tasks.Task.Delay(40000).ContinueWith(Sub(t) Signal("CONT"))
+                d.Button1.PerformClick()
+                Signal("CONT")
+                Assert.Equal("TIME OUT ERROR", d.Label55.Text)
             End Sub)
     End Sub
 

@@ -39,6 +39,18 @@ Friend Module Robot
         If robotProcess IsNot Nothing Then robotProcess.Kill()
     End Sub
 
+    ''' <summary>Ends the stand-in, as the robot is unplugged; the next Forget starts a new one.</summary>
+    Public Sub Unplug()
+        robotProcess.Kill()
+        robotProcess.WaitForExit()
+        robotProcess = Nothing
+    End Sub
+
+    ''' <summary>Stops ("STOP") or resumes ("CONT") the stand-in, as the robot falls silent or answers again.</summary>
+    Public Sub Signal(name As String)
+        Process.Start("kill", "-" & name & " " & robotProcess.Id).WaitForExit()
+    End Sub
+
     ''' <summary>Checks that the stand-in has received exactly these lines since the last check.</summary>
     Public Sub Expect(ParamArray lines() As String)
         Dim deadline = DateTime.Now.AddSeconds(5)
