@@ -573,20 +573,18 @@ Partial Public Class dance
         DANCEsendCommand("M 0")
         DANCEsendCommand("S")
 
+' Reached on normal completion and on timeout, and both ways the timers stop here. A timeout
+' skips the closing "M 0" and "S" commands.
+exit1:
         Timer1.Enabled = False
         Timer2.Enabled = False
-
-' Reached on normal completion and on timeout. A timeout skips the closing "M 0" and "S"
-' commands; one from a read or a failed port switches both timers off at TimedOut first.
-exit1:
         If TimeOut Then
             Label55.Text = "TIME OUT ERROR"
         End If
         Exit Sub
 
+' A serial read that times out, or a port that fails, ends the run as a time out.
 TimedOut:
-        Timer1.Enabled = False
-        Timer2.Enabled = False
         TimeOut = True
         Resume exit1
     End Sub
