@@ -301,7 +301,7 @@ Public Class Index
     End Sub
     Private rs As New Resizer
 
-    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Index_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
     End Sub
 
     Private Sub BtnARMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnARMS.Click

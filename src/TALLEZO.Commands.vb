@@ -803,7 +803,7 @@ Partial Public Class TALLEZO
         Me.sendCommand("S")
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub TALLEZO_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
 
     End Sub

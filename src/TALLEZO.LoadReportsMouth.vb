@@ -8,7 +8,7 @@ Partial Public Class TALLEZO
     ''' This hides the optional panels and applies the layout for the robot variant chosen in
     ''' settings. It then sizes the panels and sets CheckBox1 and autoCOMS.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TALLEZO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         GroupCOMMS.Visible = False
 
@@ -142,7 +142,7 @@ Partial Public Class TALLEZO
         PortMAN.Visible = False
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub TALLEZO_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The port is closed before the other form is shown. closePort_Click is called directly
         ' with closePort as sender.

@@ -286,7 +286,7 @@ Partial Public Class dance
         End If
     End Sub
 
-    Private Sub picCanvas_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Pic.Paint
+    Private Sub Pic_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Pic.Paint
         DrawPicture(e.Graphics)
 
     End Sub

@@ -3,7 +3,7 @@ Partial Public Class dance
 
     ' Movement Related
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicJUMP.Click, PicBEND.Click, PicJITTER.Click _
+    Private Sub PicJUMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicJUMP.Click, PicBEND.Click, PicJITTER.Click _
 , PicFLAPPING.Click, PicSWING.Click
 
         'below code describes how figure is selected by user when it is clicked upon

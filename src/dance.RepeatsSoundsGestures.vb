@@ -12,7 +12,7 @@ Partial Public Class dance
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE4up.Click
+    Private Sub BtnMOVE4up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE4up.Click
 
         ' A press at 9 gives 10, which is set back to 9. The field starts at 0, so the first up
         ' press shows 1.
@@ -29,7 +29,7 @@ Partial Public Class dance
 
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE5up.Click
+    Private Sub BtnMOVE5up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE5up.Click
 
         numberMOVES5 += 1
         If numberMOVES5 > 9 Then numberMOVES5 = 9
@@ -44,7 +44,7 @@ Partial Public Class dance
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE6up.Click
+    Private Sub BtnMOVE6up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE6up.Click
 
         numberMOVES6 += 1
         If numberMOVES6 > 9 Then numberMOVES6 = 9
@@ -58,7 +58,7 @@ Partial Public Class dance
         LblMOVE6times.Text = numberMOVES6
 
     End Sub
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE7up.Click
+    Private Sub BtnMOVE7up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE7up.Click
 
         numberMOVES7 += 1
         If numberMOVES7 > 9 Then numberMOVES7 = 9
@@ -74,7 +74,7 @@ Partial Public Class dance
     End Sub
 
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE8up.Click
+    Private Sub BtnMOVE8up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE8up.Click
 
         numberMOVES8 += 1
         If numberMOVES8 > 9 Then numberMOVES8 = 9

@@ -116,7 +116,7 @@ Partial Public Class dance
 
     End Sub
 
-    Private Sub Button5_Click_1(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
         ' CNT must index an assigned element of newPictureBox; a Nothing element throws
         ' NullReferenceException and an index outside the array throws IndexOutOfRangeException.

@@ -351,10 +351,7 @@ Partial Public Class dance
 		If numberMOVES2 = 0 Then numberMOVES2 = 1
 		LblMOVE2times.Text = numberMOVES2
 	End Sub
-	''' <summary>
-	''' This handler serves slot 3's up button, whatever its name.
-	''' </summary>
-	Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE3up.Click
+	Private Sub BtnMOVE3up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE3up.Click
 		numberMOVES3 = numberMOVES3 + 1
 		If numberMOVES3 > 9 Then numberMOVES3 = 9
 		LblMOVE3times.Text = numberMOVES3
