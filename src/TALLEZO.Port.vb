@@ -50,7 +50,7 @@ Partial Public Class TALLEZO
         ' This is the first command sent once the link opens.
         data = "J 4"
 
-        sendCommand((data))
+        sendCommand(data)
 
 
         Exit Sub

@@ -8,7 +8,6 @@ Partial Public Class TALLEZO
 
     End Sub
     Sub pbxNewZoneMoved(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseMove
-        Dim pbx As PictureBox = CType(sender, PictureBox)
         ' MouseMove also fires with no button held, so only drags between MouseDown and MouseUp
         ' move the pad.
         If OKtomove Then
@@ -49,10 +48,8 @@ Partial Public Class TALLEZO
             Label104.Text = "L " & leftMOTOR
             Label105.Text = "R " & rightMOTOR
         End If
-        pbx = Nothing
     End Sub
     Sub pbxNewZoneDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseDown
-        Dim pbx As PictureBox = CType(sender, PictureBox)
         OKtomove = True
         ' The pad location and screen mouse position at press are the reference points every later
         ' move is measured from.
@@ -60,10 +57,8 @@ Partial Public Class TALLEZO
         YY = MousePosition.Y
         xx = MousePosition.X
         s = sender
-        pbx = Nothing
     End Sub
     Sub pbxNewZoneUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseUp
-        Dim pbx As PictureBox = CType(sender, PictureBox)
         OKtomove = False ' turn off the move
 
         If sender.Name = "PictureBox1" Then
@@ -79,7 +74,6 @@ Partial Public Class TALLEZO
         Label104.Text = "L " & leftMOTOR
         Label105.Text = "R " & rightMOTOR
 
-        pbx = Nothing
     End Sub
     Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
         LeftArm = LeftArm + 1

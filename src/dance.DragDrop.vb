@@ -8,7 +8,6 @@ Partial Public Class dance
     Sub pbxNewZoneMoved(ByVal sender As Object, ByVal e As EventArgs)
 
 
-        Dim testpic As PictureBox = CType(sender, PictureBox)
 
 
         If OKtomove = True Then
@@ -237,7 +236,6 @@ Partial Public Class dance
     End Sub
 
     Sub pbxNewZoneDown(ByVal sender As Object, ByVal e As EventArgs)
-        Dim testpic As PictureBox = CType(sender, PictureBox)
         OKtomove = True
 
         ' The control's starting location and the mouse's screen position are saved together here.
@@ -254,7 +252,6 @@ Partial Public Class dance
 
 
     Sub pbxNewZoneUp(ByVal sender As Object, ByVal e As EventArgs)
-        Dim testpic As PictureBox = CType(sender, PictureBox)
         ' Clearing the flag stops later move events from repositioning the box or testing the
         ' slots.
         OKtomove = False

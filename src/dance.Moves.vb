@@ -135,12 +135,9 @@ Me.MouseClick, Pic.MouseClick
     End Sub
     Sub pbxNewZoneClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
-        Dim clickedPic As PictureBox
-        clickedPic = sender
         drag = False
         MovePicture = True
         MoveLabel = False
-        clickedPic = Nothing
 
         If e.Button = Windows.Forms.MouseButtons.Right And sender.Name = "PictureBox243" Then
         ElseIf e.Button = Windows.Forms.MouseButtons.Right Then

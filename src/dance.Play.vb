@@ -7,7 +7,7 @@ Partial Public Class dance
         ' same time.
         Timer1.Interval = 5000
         TALLEZO.SerialPort1.ReadTimeout = Timer1.Interval
-        timeremaining = 5000
+        timeremaining = Timer1.Interval
         Timer1.Enabled = True
         Timer2.Enabled = True
         ' This must be cleared before any wait loop runs, or a TimeOut latched by a previous run
@@ -56,7 +56,7 @@ Partial Public Class dance
             ' the 5000 ms started at the previous reset. It is restarted here only for the
             ' trailing wait.
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             ' Reached with DANCEFAcknowledgeRX already True whenever the For loop ran at least
             ' once, because nothing clears the flag after the last "&&F". So this body only runs
             ' when the repeat count is zero or less and no earlier F is still latched.
@@ -94,7 +94,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -127,7 +127,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -160,7 +160,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -193,7 +193,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -226,7 +226,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -259,7 +259,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -292,7 +292,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -325,7 +325,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -358,7 +358,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -391,7 +391,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -424,7 +424,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -457,7 +457,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -490,7 +490,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -523,7 +523,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -556,7 +556,7 @@ Partial Public Class dance
             Next
 
             Timer1.Interval = 5000
-            timeremaining = 5000
+            timeremaining = Timer1.Interval
             Do While DANCEFAcknowledgeRX = False
                 Dim str = TALLEZO.SerialPort1.ReadLine
                 Me.Invoke(myD1, str)
@@ -650,7 +650,7 @@ SerialPort_ErrorReceived:
         oneLine = Mid(myString, 1, 2)
         ' Only the first three characters matter. "&&A" sets the A flag, and "&&F" or anything
         ' starting with it, such as "&&Fx", sets the F flag. Any other line is ignored.
-        If ((oneLine = "&&")) Then
+        If oneLine = "&&" Then
             oneLine = Mid(myString, 3, 1)
             If oneLine = "A" Then
                 PicACK.BackColor = Color.Green

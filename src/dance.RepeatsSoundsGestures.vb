@@ -289,7 +289,7 @@ Partial Public Class dance
         NewX.X = 625
         NewX.Y = 250
         newPictureBox(CNT).Location = NewX
-        Pic.Controls.Add(CType(newPictureBox(CNT), Control))
+        Pic.Controls.Add(newPictureBox(CNT))
         ' MousePosition is in screen coordinates, not relative to Pic or the form.
         YY = MousePosition.Y
         xx = MousePosition.X
@@ -377,7 +377,7 @@ Partial Public Class dance
         NewX.X = 625
         NewX.Y = 250
         newPictureBox(CNT).Location = NewX
-        Pic.Controls.Add(CType(newPictureBox(CNT), Control))
+        Pic.Controls.Add(newPictureBox(CNT))
         YY = MousePosition.Y
         xx = MousePosition.X
         AddHandler newPictureBox(CNT).MouseClick, AddressOf Me.pbxNewZoneClicked
