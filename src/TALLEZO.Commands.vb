@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Partial Public Class TALLEZO
     Inherits System.Windows.Forms.Form
 

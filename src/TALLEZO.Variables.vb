@@ -1,12 +1,3 @@
-Imports System
-Imports System.ComponentModel
-Imports System.IO.Ports
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports System.Data.SqlClient
-Imports Microsoft.VisualBasic
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.TextBox
-
 Partial Public Class TALLEZO
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-
 Partial Public Class dance
     Inherits System.Windows.Forms.Form
 

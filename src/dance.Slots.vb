@@ -1,9 +1,3 @@
-#Region " Imports "
-Imports System.Drawing.Drawing2D
-Imports System.Runtime.Serialization.Formatters.Binary
-#End Region
-
-
 Partial Public Class dance
 	Inherits System.Windows.Forms.Form
 
