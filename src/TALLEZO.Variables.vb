@@ -165,7 +165,7 @@ Partial Public Class TALLEZO
 #End Region
 
     ''' <summary>
-    ''' Field initializers, including the delegate below, run before this body, so controls created
+    ''' Field initializers, including the delegate above, run before this body, so controls created
     ''' by InitializeComponent do not exist yet while they run.
     ''' </summary>
     Public Sub New()

@@ -204,10 +204,6 @@ Partial Public Class TALLEZO
     Private m_BufferBitmap As Bitmap
     Public m_BufferGraphics As Graphics
 
-    ''' <summary>
-    ''' In VB.NET the trailing As Integer applies to every name in the list, so temp, leftMOTOR,
-    ''' rightMOTOR and deadband are all Integer and all start at 0.
-    ''' </summary>
     Private temp As Integer
     Private leftMOTOR As Integer
     Private rightMOTOR As Integer

@@ -14,8 +14,7 @@ Partial Public Class dance
 
     Private Sub BtnMOVE4up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMOVE4up.Click
 
-        ' A press at 9 gives 10, which is set back to 9. The field starts at 0, so the first up
-        ' press shows 1.
+        ' A press at 9 gives 10, which is set back to 9.
         numberMOVES4 += 1
         If numberMOVES4 > 9 Then numberMOVES4 = 9
         LblMOVE4times.Text = numberMOVES4

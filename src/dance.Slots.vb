@@ -1,7 +1,7 @@
 Partial Public Class dance
 	Inherits System.Windows.Forms.Form
 
-#Region "Events Form1 controle buttons"
+#Region "Events dance controle buttons"
 
 
 	''' <summary>
@@ -318,7 +318,7 @@ Partial Public Class dance
 	End Sub
 #End Region
 
-#Region "Events Form1 repeat controle buttons"
+#Region "Events dance repeat controle buttons"
 
 	''' <summary>
 	''' The repeat count is clamped to 9 at the top.
