@@ -291,9 +291,9 @@ Partial Public Class dance
 
     ''' <summary>
     ''' Moves the end point of the shape or measurement being drawn to the mouse, and keeps the
-    ''' ellipse's corner and size, which Layout1_MouseUp draws from, in step with the two points.
+    ''' ellipse's corner and size, which dance_MouseUp draws from, in step with the two points.
     ''' </summary>
-    Private Sub Layout1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Pic.MouseMove, PctMOVE1.MouseMove
+    Private Sub dance_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Pic.MouseMove, PctMOVE1.MouseMove
         If m_Drawing Then
             m_X2 = e.X
             m_Y2 = e.Y
@@ -314,7 +314,7 @@ Partial Public Class dance
     ''' This handles both the form and Pic, so e.X and e.Y are relative to whichever control raised
     ''' the event.
     ''' </summary>
-    Private Sub Layout1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Pic.MouseDown
+    Private Sub dance_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Pic.MouseDown
         ' Start drawing.
 
 

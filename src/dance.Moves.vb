@@ -126,7 +126,7 @@ Partial Public Class dance
 
 
     End Sub
-    Private Sub Layout1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+    Private Sub dance_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
 Handles _
 Me.MouseClick, Pic.MouseClick
         If drag = True Then

@@ -10,7 +10,7 @@ Partial Public Class dance
 	''' clears m_Drawing, so the later branches skip. If several tool flags are set, only the first
 	''' in the order line, arrow, square, ellipse, measure records anything.
 	''' </summary>
-	Private Sub Layout1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+	Private Sub dance_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
 			Handles Me.MouseUp, Pic.MouseUp
 		If m_DrawingENABLE Then
 			If m_Drawing Then
